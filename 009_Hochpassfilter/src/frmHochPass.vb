@@ -139,6 +139,7 @@ Public Class frmHochPass
     End Sub
 
     Private Sub frmHochPass_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        VScrollBarC_Scroll(VScrollBarC, Nothing)
+        VScrollBarR_Scroll(VScrollBarR, Nothing)
     End Sub
 End Class

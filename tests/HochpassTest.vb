@@ -1,0 +1,36 @@
+Imports Hochpassfilter
+
+Public Class HochpassTest
+    <Fact>
+    Sub BeschriftungFolgtDenReglernAbStart()
+        Using f As New frmHochPass
+            f.Show()
+            Assert.Equal("C =  .17 µF    ", f.lbC.Text)
+            Assert.Equal("R =  2 kOhm", f.lbR.Text)
+            Schieben(f.VScrollBarC, 100)
+            Schieben(f.VScrollBarR, 20)
+            Schieben(f.VScrollBarF, 5)
+            Assert.Equal("C =  .02 µF    ", f.lbC.Text)
+            Assert.Equal("R =  1 kOhm", f.lbR.Text)
+            Assert.Equal("f =  2 kHz", f.lbF.Text)
+            Ticken(f.Timer1)
+            Assert.Equal(2, Feld(f, "pixelx"))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub BeideKurvenBleibenImBild()
+        Using f As New frmHochPass
+            f.Show()
+            For Each C In {2, 100}
+                Schieben(f.VScrollBarC, C)
+                For i = 1 To 80
+                    Ticken(f.Timer1)
+                    Assert.InRange(CInt(Feld(f, "pixelx")), 0, 149)
+                    Assert.InRange(CDbl(Feld(f, "pixely")), 5, 115)
+                    Assert.InRange(CDbl(Feld(f, "pixelyb")), 5, 115)
+                Next
+            Next
+        End Using
+    End Sub
+End Class
