@@ -88,6 +88,7 @@ Public Class frmHochPass
             PictureBox1.Image = Nothing
             PictureBox1.Refresh()
             pixelx = 0
+            pSet(0, pixely)
         End If
 
         ' At 1 kHz one period spans 50 ticks, or 100 pixels.
@@ -113,6 +114,7 @@ Public Class frmHochPass
             PictureBox1.Image = Nothing
             PictureBox1.Refresh()
             pixelxb = 0
+            pSet2(0, pixelyb)
         End If
 
         vtb = vtb + (7.2 * f)
