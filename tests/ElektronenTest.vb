@@ -44,4 +44,15 @@ Public Class ElektronenTest
         End Using
         Assert.Equal(langsam + 8, schnell)
     End Sub
+
+    <Fact>
+    Sub ZweiTeilchenAufEinerStelle()
+        Using f = Zeigen(2)
+            Dim zwei = Feld(f, "Elektronen")(2).Teil
+            zwei.Left = Teilchen(f, 1).X
+            zwei.Top = Teilchen(f, 1).Y
+            Ticken(f.Timer1)
+            Assert.NotEqual(Teilchen(f, 1), Teilchen(f, 2))
+        End Using
+    End Sub
 End Class

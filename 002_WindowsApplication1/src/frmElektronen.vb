@@ -28,7 +28,7 @@ Public Class frmElektronen
             Elektronen(i) = Elek
         Next
 
-        For i As Object = 0 To anzWand / 2
+        For i As Object = 0 To anzWand / 2 - 1
             Dim Elek As New Elektron
             ' Wall spacing is 368 / 10 - 5 = 31.8 pixels.
             Dim x As Object = pb1.Width / 10 - 5
@@ -40,7 +40,7 @@ Public Class frmElektronen
             End If
             Elektronen(20 + i + 1) = (Elek)
         Next
-        For i As Object = 0 To anzWand / 2
+        For i As Object = 0 To anzWand / 2 - 1
             Dim Elek As New Elektron
 
             Dim y As Object
@@ -49,7 +49,7 @@ Public Class frmElektronen
             Dim x As Object = pb1.Width / 10 - 5
             y = 133
             Elek.Zeichnen(x * i, y, pb1)
-            Elektronen(30 + i + 2) = Elek
+            Elektronen(30 + i + 3) = Elek
         Next
     End Sub
 
@@ -63,8 +63,9 @@ Public Class frmElektronen
                 Dim dy As Object = CType(Elektronen(e).Teil, OvalShape).Top - CType(Elektronen(i).Teil, OvalShape).Top
                 Dim r2 As Object = dx ^ 2 + dy ^ 2
                 ' 900 / r2 / Sqrt(r2) is 900/r³, so dx * r is a push of 900/r² along dx. Example:
-                ' dx = 30, dy = 0 gives r = 1/30, so kx drops by 1.
-                Dim r As Object = 900 / r2 / Math.Sqrt(r2)
+                ' dx = 30, dy = 0 gives r = 1/30, so kx drops by 1; two on one spot push
+                ' neither.
+                Dim r As Object = If(r2 = 0, 0, 900 / r2 / Math.Sqrt(r2))
                 ' Subtracting pushes the particle away from each other one; kx and ky are Integer,
                 ' so each push under 0.5 rounds away.
                 kx -= (dx) * r
