@@ -16,12 +16,15 @@ Public Class frmNetz
         pSzw = New Rectangle(P1, New Size(pz))
         With PictureBox1.CreateGraphics
             .DrawRectangle(Pens.LightGreen, pSzw)
+            .Dispose()
         End With
     End Sub
     Private Sub Line(ByVal x As Integer, ByVal y As Integer)
         P2.X = x
         P2.Y = y
-        PictureBox1.CreateGraphics.DrawLine(stiftl, P1, P2)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawLine(stiftl, P1, P2)
+        End Using
         P1.X = x
         P1.Y = y
     End Sub

@@ -10,7 +10,9 @@ Public Class frmGegenkopplung
         pz.Y = 1
 
         Dim r As New Rectangle(P1, New Size(pz))
-        PictureBox1.CreateGraphics.DrawRectangle(Pens.LightGreen, r)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawRectangle(Pens.LightGreen, r)
+        End Using
     End Sub
 
     ''' <summary>
@@ -19,7 +21,9 @@ Public Class frmGegenkopplung
     Sub Line(ByVal x As Integer, ByVal y As Integer)
         P2.X = x
         P2.Y = y
-        PictureBox1.CreateGraphics.DrawLine(stiftl, P1, P2)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawLine(stiftl, P1, P2)
+        End Using
         P1.X = x
         P1.Y = y
     End Sub

@@ -21,22 +21,30 @@ Public Class frmHochPass
     Private Sub pSet(ByVal x As Integer, ByVal y As Integer)
         P1.X = x : P1.Y = y : pz.X = 1 : pz.Y = 1
         Dim rect As Rectangle = New System.Drawing.Rectangle(P1, New Size(pz))
-        PictureBox1.CreateGraphics.DrawRectangle(Drawing.Pens.LightGreen, rect)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawRectangle(Drawing.Pens.LightGreen, rect)
+        End Using
     End Sub
     Private Sub Line(ByVal x As Integer, ByVal y As Integer)
         P2.X = x : P2.Y = y
-        PictureBox1.CreateGraphics.DrawLine(stiftl, P1, P2)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawLine(stiftl, P1, P2)
+        End Using
         P1.X = x : P1.Y = y
     End Sub
 
     Private Sub pSet2(ByVal x As Integer, ByVal y As Integer)
         P1b.X = x : P1b.Y = y : pzb.X = 1 : pzb.Y = 1
         Dim rect As Rectangle = New System.Drawing.Rectangle(P1b, New Size(pz))
-        PictureBox1.CreateGraphics.DrawRectangle(Drawing.Pens.LightGreen, rect)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawRectangle(Drawing.Pens.LightGreen, rect)
+        End Using
     End Sub
     Private Sub Line2(ByVal x As Integer, ByVal y As Integer)
         P2b.X = x : P2b.Y = y
-        PictureBox1.CreateGraphics.DrawLine(stiftl, P1b, P2b)
+        Using g = PictureBox1.CreateGraphics
+            g.DrawLine(stiftl, P1b, P2b)
+        End Using
         P1b.X = x : P1b.Y = y
     End Sub
 
