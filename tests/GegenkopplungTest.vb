@@ -31,6 +31,10 @@ Public Class GegenkopplungTest
             Next
             Assert.Equal(15.0, hoehen.Min(), 6)
             Assert.Equal(113.0, hoehen.Max(), 6)
+            ' 7.2 degrees a tick: the trace repeats after 50 ticks.
+            For i = 0 To 109
+                Assert.Equal(hoehen(i), hoehen(i + 50), 6)
+            Next
         End Using
     End Sub
 End Class

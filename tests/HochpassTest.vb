@@ -33,4 +33,17 @@ Public Class HochpassTest
             Next
         End Using
     End Sub
+
+    <Fact>
+    Sub EinePeriodeDauert50Takte()
+        Using f As New frmHochPass
+            f.Show()
+            ' 7.2 degrees a tick at 1 kHz: both traces repeat after 50 ticks.
+            Ticken(f.Timer1)
+            Dim ein As Double = Feld(f, "pixelyb"), aus As Double = Feld(f, "pixely")
+            Ticken(f.Timer1, 50)
+            Assert.Equal(ein, Feld(f, "pixelyb"), 6)
+            Assert.Equal(aus, Feld(f, "pixely"), 6)
+        End Using
+    End Sub
 End Class

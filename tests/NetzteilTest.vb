@@ -31,6 +31,9 @@ Public Class NetzteilTest
             Ticken(f.Timer1, 20)
             Assert.Equal(17.0, Feld(f, "uc"), 6)
             Assert.Equal(115 - 17 * 5, Feld(f, "pixelY"), 6)
+            ' A period is 80 ticks, so the peak after that comes at tick 100.
+            Ticken(f.Timer1, 40)
+            Assert.Equal(17.0, Feld(f, "uc"), 6)
         End Using
     End Sub
 End Class

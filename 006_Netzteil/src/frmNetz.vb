@@ -47,8 +47,8 @@ Public Class frmNetz
         End If
         'calculate oscillation with a counter variable
         vt = vt + 4.5
-        If vt >= 361 Then
-            vt = 0
+        If vt >= 360 Then
+            vt = vt - 360
         End If
         'change degrees to radiants
         bogenmass = Math.PI * vt / 180

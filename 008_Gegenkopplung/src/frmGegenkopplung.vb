@@ -86,8 +86,8 @@ Public Class frmGegenkopplung
 
         ' At 7.2 degrees per 20 ms tick, one sine period takes 50 ticks, or one second.
         vt = vt + 7.2 * f
-        If vt >= 361 Then
-            vt = 0
+        If vt >= 360 Then
+            vt = vt - 360
         End If
 
         x = (3.141592653589793 * vt) / 180.0

@@ -101,7 +101,7 @@ Public Class frmHochPass
 
         ' At 1 kHz one period spans 50 ticks, or 100 pixels.
         vt = vt + (7.2 * f)
-        If vt >= 361 Then vt = 0
+        If vt >= 360 Then vt = vt - 360
 
         Dim p = (Math.PI * ((vt + phase) / 180))
         Dim u = u0 + Math.Sin(p) * umax
@@ -126,7 +126,7 @@ Public Class frmHochPass
         End If
 
         vtb = vtb + (7.2 * f)
-        If vtb >= 361 Then vtb = 0
+        If vtb >= 360 Then vtb = vtb - 360
 
         Dim p = (Math.PI * ((vtb + phase) / 180))
         Dim u = u0 + Math.Sin(p) * umax
