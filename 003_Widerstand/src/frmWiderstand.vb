@@ -9,7 +9,7 @@ Public Class frmWiderstand
     Dim vzuhei As Byte
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWiderstand_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '  E24 Reihe initialisieren
         Werte(1) = 10
         Werte(2) = 11
@@ -57,7 +57,7 @@ Public Class frmWiderstand
         berechnen()
     End Sub
 
-    Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sR.Scroll
+    Private Sub sR_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sR.Scroll
         berechnen()
 
     End Sub

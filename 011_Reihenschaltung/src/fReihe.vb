@@ -1,6 +1,6 @@
 Public Class fReihe
     Dim I, U, R1, R2, Ur1, Ur2
-    Private Sub VScrollBar1_Scroll(sender As System.Object, e As System.Windows.Forms.ScrollEventArgs) Handles vbSp.Scroll
+    Private Sub vbSp_Scroll(sender As System.Object, e As System.Windows.Forms.ScrollEventArgs) Handles vbSp.Scroll
         Berech()
     End Sub
     Private Sub vbR1_Scroll(sender As System.Object, e As System.Windows.Forms.ScrollEventArgs) Handles vbR1.Scroll
