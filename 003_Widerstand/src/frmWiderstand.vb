@@ -63,7 +63,7 @@ Public Class frmWiderstand
     End Sub
 
     Private Sub berechnen()
-        Dim Koeff, SR3, Stellung, Rest, Temp, Huebsch
+        Dim Koeff, Widerstandswert, Stellung, Rest, Temp
         '  Widerstand der E24 Reihe berechnen
         Stellung = sR.Value
         ' sR runs from 0 to 144. Rest picks one of the 24 E24 values and Koeff the decade from 0
@@ -78,19 +78,18 @@ Public Class frmWiderstand
             Temp *= 10
         Next
         ' Werte starts at index 1, hence Rest + 1.
-        SR3 = Werte(Rest + 1) * Temp
+        Widerstandswert = Werte(Rest + 1) * Temp
         '  neuen Widerstand schreiben
-        If SR3 < 1000 Then
-            lR.Text = Str(SR3) + " Ohm"
+        If Widerstandswert < 1000 Then
+            lR.Text = Str(Widerstandswert) + " Ohm"
         End If
-        If SR3 >= 1000 Then
-            lR.Text = Str(SR3 / 1000) + " KiloOhm"
+        If Widerstandswert >= 1000 Then
+            lR.Text = Str(Widerstandswert / 1000) + " KiloOhm"
         End If
         ' This test must stay after the KiloOhm test so that it overwrites that text.
-        If SR3 >= 1000000 Then
-            lR.Text = Str(SR3 / 1000000) + " MegaOhm"
+        If Widerstandswert >= 1000000 Then
+            lR.Text = Str(Widerstandswert / 1000000) + " MegaOhm"
         End If
-        lR2.Text = Str(Rest) + "  " + Str(Koeff)
         Temp = Werte(Rest + 1) \ 10
         lR1.Text = Str(Temp)
         R1.BackColor = Farben(Temp)
@@ -99,32 +98,30 @@ Public Class frmWiderstand
         R2.BackColor = Farben(Temp)
         ' The third band is the multiplier. With a two-digit base its exponent is Koeff, which
         ' stays inside Farben(0..9).
-        Huebsch = Koeff
         lR3.Text = ""
         If Koeff > 0 Then
             For i As Object = 1 To Koeff
                 lR3.Text = lR3.Text + "0"
             Next
         End If
-        R3.BackColor = Farben(Huebsch)
+        R3.BackColor = Farben(Koeff)
 
         '  Toleranz er
         lR4.Text = "±5%"
 
         '  Strom berechnen
-        Dim v, a, Leistung, Kein_Ne_Hochrechnung
-        v = SR3
+        Dim a, Leistung, Spannung
         ' hU runs from 0 to 240, giving 0 to 24.0 V in 0.1 V steps.
-        Kein_Ne_Hochrechnung = Me.hU.Value / 10
-        lV.Text = "Spannung = " + Str(Kein_Ne_Hochrechnung) + " V"
+        Spannung = Me.hU.Value / 10
+        lV.Text = "Spannung = " + Str(Spannung) + " V"
         ' Volt over Ohm times 1000 gives mA. The smallest value is 10 Ohm, so this never divides
         ' by zero.
-        a = Kein_Ne_Hochrechnung / v * 1000
+        a = Spannung / Widerstandswert * 1000
         a = Int(a * 1000) / 1000
         lA.Text = "Strom = " + Str(Math.Round(a, 3)) + " mA"
         ' V times mA gives mW, so 250 is the quarter-watt limit. 24 V on 10 Ohm gives 2400 mA and
         ' 57600 mW.
-        Leistung = Kein_Ne_Hochrechnung * a
+        Leistung = Spannung * a
         Leistung = Int(Leistung * 1000) / 1000
         lP.Text = "Leistung = " + Str(Math.Round(Leistung, 3)) + " mW"
         If Leistung <= 250 Then
