@@ -13,8 +13,6 @@ Public Class frmInnen
         Ui = (sbSpannung.Maximum - sbSpannung.Value + sbSpannung.Minimum) / 10
         Ri = (sbInnen.Maximum - sbInnen.Value + sbInnen.Minimum) / 10
         Ra = (sbOhm.Maximum - sbOhm.Value + sbOhm.Minimum) / 10
-        Ia = "1"
-        Ua = "1"
         ' With the designer ranges, Ri + Ra is at least 1.1, so this never divides by zero.
         Ia = Ui / (Ri + Ra)
         ' Must follow the Ia line; this is the terminal voltage across Ra.
