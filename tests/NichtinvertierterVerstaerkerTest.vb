@@ -7,7 +7,7 @@ Public Class NichtinvertierterVerstaerkerTest
             f.Show()
             Assert.Equal("U+ =  0 V", f.lUplus.Text)
             Assert.Equal("R1 =  10 k", f.lR1.Text)
-            Schieben(f.sRx, -20)
+            Schieben(f.sUi, -20)
             Assert.Equal("U+ =  2 V", f.lUplus.Text)
             Assert.Equal("Uo =  4 V", f.lUo.Text)
             Assert.Equal("U- =  2 V", f.lUminus.Text)
@@ -23,10 +23,10 @@ Public Class NichtinvertierterVerstaerkerTest
         Using f As New frmNIV
             f.Show()
             ' Ui = 10 V would give 20 V; clipped, U- is the divider's share of 9.5 V.
-            Schieben(f.sRx, -100)
+            Schieben(f.sUi, -100)
             Assert.Equal("Uo =  9.5 V", f.lUo.Text)
             Assert.Equal("U- =  4.75 V", f.lUminus.Text)
-            Schieben(f.sRx, 100)
+            Schieben(f.sUi, 100)
             Assert.Equal("Uo = -9.5 V", f.lUo.Text)
             Assert.Equal("U- = -4.75 V", f.lUminus.Text)
         End Using

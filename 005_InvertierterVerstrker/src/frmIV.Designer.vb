@@ -23,7 +23,7 @@ Partial Class frmIV
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmIV))
-        Me.sRx = New System.Windows.Forms.VScrollBar()
+        Me.sUi = New System.Windows.Forms.VScrollBar()
         Me.sR1 = New System.Windows.Forms.HScrollBar()
         Me.sR2 = New System.Windows.Forms.HScrollBar()
         Me.lR1 = New System.Windows.Forms.Label()
@@ -34,14 +34,14 @@ Partial Class frmIV
         Me.lUi = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'sRx
+        'sUi
         '
-        Me.sRx.LargeChange = 1
-        Me.sRx.Location = New System.Drawing.Point(62, 167)
-        Me.sRx.Minimum = -100
-        Me.sRx.Name = "sRx"
-        Me.sRx.Size = New System.Drawing.Size(19, 86)
-        Me.sRx.TabIndex = 0
+        Me.sUi.LargeChange = 1
+        Me.sUi.Location = New System.Drawing.Point(62, 167)
+        Me.sUi.Minimum = -100
+        Me.sUi.Name = "sUi"
+        Me.sUi.Size = New System.Drawing.Size(19, 86)
+        Me.sUi.TabIndex = 0
         '
         'sR1
         '
@@ -146,7 +146,7 @@ Partial Class frmIV
         Me.Controls.Add(Me.lR1)
         Me.Controls.Add(Me.sR2)
         Me.Controls.Add(Me.sR1)
-        Me.Controls.Add(Me.sRx)
+        Me.Controls.Add(Me.sUi)
         Me.MaximizeBox = False
         Me.MaximumSize = New System.Drawing.Size(505, 371)
         Me.MinimumSize = New System.Drawing.Size(505, 371)
@@ -156,7 +156,7 @@ Partial Class frmIV
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents sRx As System.Windows.Forms.VScrollBar
+    Friend WithEvents sUi As System.Windows.Forms.VScrollBar
     Friend WithEvents sR1 As System.Windows.Forms.HScrollBar
     Friend WithEvents sR2 As System.Windows.Forms.HScrollBar
     Friend WithEvents lR1 As System.Windows.Forms.Label

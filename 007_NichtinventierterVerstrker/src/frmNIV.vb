@@ -1,14 +1,14 @@
 Public Class frmNIV
     Dim Ui, R1, R2, V, Uo, Uv, Uminus, Rv
 
-    Private Sub sRx_Scroll(sender As Object, e As ScrollEventArgs) Handles sRx.Scroll
+    Private Sub sUi_Scroll(sender As Object, e As ScrollEventArgs) Handles sUi.Scroll
         berechnen()
     End Sub
 
     Private Sub berechnen()
 
         ' A vertical bar's top is its minimum, so negating maps -100..100 to +10..-10 V.
-        Ui = -1 * (sRx.Value / 10)
+        Ui = -1 * (sUi.Value / 10)
         ' sR2 sets R1 and sR1 sets R2. sR1 stops at 19, so R2 is at least 1 and never divides by
         ' zero.
         R1 = 20 - sR2.Value
