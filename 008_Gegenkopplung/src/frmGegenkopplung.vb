@@ -54,12 +54,11 @@ Public Class frmGegenkopplung
     End Sub
 
     Private Sub ZeichnenSin(ByVal f As Integer, ByVal u0 As Integer, ByVal umax As Integer, ByVal dime As Double)
-        Dim uei, u As Object
+        Dim uei As Object
         Dim WertAus As Object
         Dim WertGegen As Object
         Dim WertGegen1 As Object
         Dim faktor As Object
-        Dim uei1 As Object
         Dim kf As Integer = 270000
         Dim x
 
@@ -90,7 +89,7 @@ Public Class frmGegenkopplung
             vt = vt - 360
         End If
 
-        x = (3.141592653589793 * vt) / 180.0
+        x = (Math.PI * vt) / 180.0
 
         uei = u0 + Math.Sin(x) * ui
 
