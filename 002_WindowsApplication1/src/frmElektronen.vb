@@ -7,7 +7,7 @@ Public Class frmElektronen
     Dim anzElem As Object = anzElek + anzWand
     Dim vspeed As Object = 2
     Dim vi As Object
-    Dim Elektronen(anzElek + anzWand) As Elektron
+    Dim Elektronen(anzElem) As Elektron
 
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -21,7 +21,6 @@ Public Class frmElektronen
     End Sub
 
     Private Sub frmElektronen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim B As New Elektron
         For i As Object = 1 To anzElek
             Dim Elek As New Elektron
             Elek.Zeichnen(0, 0, pb1)
@@ -38,18 +37,17 @@ Public Class frmElektronen
             Else
                 Elek.Zeichnen(x * i, y, pb1)
             End If
-            Elektronen(20 + i + 1) = (Elek)
+            Elektronen(anzElek + i + 1) = Elek
         Next
         For i As Object = 0 To anzWand / 2 - 1
             Dim Elek As New Elektron
 
             Dim y As Object
-            If i > 10 Then y = 115 Else y = 0
 
             Dim x As Object = pb1.Width / 10 - 5
             y = 133
             Elek.Zeichnen(x * i, y, pb1)
-            Elektronen(30 + i + 3) = Elek
+            Elektronen(anzElek + anzWand / 2 + i + 1) = Elek
         Next
     End Sub
 
@@ -59,8 +57,8 @@ Public Class frmElektronen
 
         For e As Object = 1 To anzElem
             If i <> e Then
-                Dim dx As Object = CType(Elektronen(e).Teil, OvalShape).Left - CType(Elektronen(i).Teil, OvalShape).Left
-                Dim dy As Object = CType(Elektronen(e).Teil, OvalShape).Top - CType(Elektronen(i).Teil, OvalShape).Top
+                Dim dx As Object = Elektronen(e).Teil.Left - Elektronen(i).Teil.Left
+                Dim dy As Object = Elektronen(e).Teil.Top - Elektronen(i).Teil.Top
                 Dim r2 As Object = dx ^ 2 + dy ^ 2
                 ' 900 / r2 / Sqrt(r2) is 900/r³, so dx * r is a push of 900/r² along dx. Example:
                 ' dx = 30, dy = 0 gives r = 1/30, so kx drops by 1; two on one spot push
