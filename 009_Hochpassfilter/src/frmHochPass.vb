@@ -64,10 +64,10 @@ Public Class frmHochPass
         Dim Up = 2
         ' Capacitive reactance in Ohm; f is in kHz, hence the factor 1000. At 1 kHz and 0.17 µF it
         ' is about 936 Ohm.
-        Dim Ul = 1 / ((f * 1000) * 2 * Math.PI * C)
-        Dim Uabsolut = Math.Sqrt((R * R + Ul * Ul))
+        Dim Xc = 1 / ((f * 1000) * 2 * Math.PI * C)
+        Dim Z = Math.Sqrt((R * R + Xc * Xc))
         ' Output amplitude across R: with R = 2000 Ohm, 2 * 2000 / 2208 ≈ 1.81 V.
-        Dim Urel = (Up * R) / Uabsolut
+        Dim Urel = (Up * R) / Z
 
         ' Output lead in degrees, here about 25.
         Dim phase = Math.Acos((Urel / Up)) * 180 / Math.PI
