@@ -18,7 +18,7 @@ Public Class frmMain
             Ib = (Ui - Ube) / 100
         End If
         ' Ube and Ib depend on each other, so four fixed passes refine both.
-        For iii As Integer = 1 To 4
+        For i As Integer = 1 To 4
             If Ib > 0 Then
                 ' The Ib > 0 check keeps zero out of Math.Log.
                 Ube = 0.6 + Math.Log(Ib / 0.1) * 0.02886
